@@ -6,13 +6,12 @@ Imports iTextSharp.text.pdf
 Module Helpers
 
     ' Form1 reads and writes Language.ini and outdirectory relative to the working directory.
-    Function NewWorkDir(Optional language As String = Nothing) As String
+    Sub NewWorkDir(Optional language As String = Nothing)
         Dim dir = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
         Directory.CreateDirectory(dir)
         Directory.SetCurrentDirectory(dir)
         If language IsNot Nothing Then File.WriteAllText("Language.ini", language, Text.Encoding.Default)
-        Return dir
-    End Function
+    End Sub
 
     Function StartForm() As Split_PDF.Form1
         Dim form As New Split_PDF.Form1()
