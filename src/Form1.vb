@@ -168,8 +168,9 @@ Public Class Form1
     End Sub
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
-        ' The per-file page count is the selected index + 1, since the items run 1..N.
-        SplitAndSave("file.pdf", "outdirectory", ComboBox1.SelectedIndex + 1)
+        ' The per-file page count is the selected index + 1, since the items run 1..N. The parts go
+        ' to the folder that Button2 opens.
+        SplitAndSave("file.pdf", вихідна_папка, ComboBox1.SelectedIndex + 1)
 
     End Sub
     '===========================================================================================================================
@@ -194,23 +195,24 @@ Public Class Form1
                         Dim part_file_name As String = Name_file & " (" & first_page & "-" & end_page & ").pdf"
                         Dim outputDocument As New Document
                         ' FileMode.Create overwrites an earlier part with the same name.
-                        Dim outputFile As New IO.FileStream(outputPath & "\" & part_file_name, IO.FileMode.Create)
-                        Dim copy As New PdfCopy(outputDocument, outputFile)
-                        outputDocument.Open()
+                        Using outputFile As New IO.FileStream(outputPath & "\" & part_file_name, IO.FileMode.Create)
+                            Dim copy As New PdfCopy(outputDocument, outputFile)
+                            outputDocument.Open()
 
-                        ' Shortens only the final part. Example: i = 10 with 3 per file on a
-                        ' 10-page document gives 10 + 3 > 10, so SplitCount becomes 1.
-                        If i + SplitCount > reader.NumberOfPages Then
-                            SplitCount = reader.NumberOfPages - i + 1
-                        End If
-                        For y As Integer = 0 To SplitCount - 1
-                            copy.AddPage(copy.GetImportedPage(reader, i + y))
-                            ' Maximum is the page count, so in split mode the bar reaches it on
-                            ' the last copied page.
-                            ToolStripProgressBar1.Value += 1
-                            Label4.Text = ToolStripProgressBar1.Value & " / " & ToolStripProgressBar1.Maximum
-                        Next
-                        outputDocument.Close()
+                            ' Shortens only the final part. Example: i = 10 with 3 per file on a
+                            ' 10-page document gives 10 + 3 > 10, so SplitCount becomes 1.
+                            If i + SplitCount > reader.NumberOfPages Then
+                                SplitCount = reader.NumberOfPages - i + 1
+                            End If
+                            For y As Integer = 0 To SplitCount - 1
+                                copy.AddPage(copy.GetImportedPage(reader, i + y))
+                                ' Maximum is the page count, so in split mode the bar reaches it on
+                                ' the last copied page.
+                                ToolStripProgressBar1.Value += 1
+                                Label4.Text = ToolStripProgressBar1.Value & " / " & ToolStripProgressBar1.Maximum
+                            Next
+                            outputDocument.Close()
+                        End Using
                         currentPage += 1
                         first_page += ComboBox1.SelectedIndex + 1
                         end_page += ComboBox1.SelectedIndex + 1
@@ -230,20 +232,21 @@ Public Class Form1
                     For i As Integer = ComboBox2.Text To ComboBox3.Text Step SplitCount
                         Dim part_file_name As String = Name_file & " (" & first_page & "-" & end_page & ").pdf"
                         Dim outputDocument As New Document
-                        Dim outputFile As New IO.FileStream(outputPath & "\" & part_file_name, IO.FileMode.Create)
-                        Dim copy As New PdfCopy(outputDocument, outputFile)
-                        outputDocument.Open()
-                        ' This bound is the document's last page, not ComboBox3.
-                        If i + SplitCount > reader.NumberOfPages Then
-                            SplitCount = reader.NumberOfPages - i + 1
-                        End If
-                        For y As Integer = 0 To SplitCount - 1
-                            copy.AddPage(copy.GetImportedPage(reader, i + y))
-                            ' In this mode the bar is not advanced per page; it is filled once
-                            ' after the loops.
-                            Label4.Text = ToolStripProgressBar1.Value & " / " & ToolStripProgressBar1.Maximum
-                        Next
-                        outputDocument.Close()
+                        Using outputFile As New IO.FileStream(outputPath & "\" & part_file_name, IO.FileMode.Create)
+                            Dim copy As New PdfCopy(outputDocument, outputFile)
+                            outputDocument.Open()
+                            ' This bound is the document's last page, not ComboBox3.
+                            If i + SplitCount > reader.NumberOfPages Then
+                                SplitCount = reader.NumberOfPages - i + 1
+                            End If
+                            For y As Integer = 0 To SplitCount - 1
+                                copy.AddPage(copy.GetImportedPage(reader, i + y))
+                                ' In this mode the bar is not advanced per page; it is filled once
+                                ' after the loops.
+                                Label4.Text = ToolStripProgressBar1.Value & " / " & ToolStripProgressBar1.Maximum
+                            Next
+                            outputDocument.Close()
+                        End Using
                         currentPage += 1
                     Next
                 End If

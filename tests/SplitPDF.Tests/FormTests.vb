@@ -68,11 +68,11 @@ Public Class FormTests
             Assert.Equal({"Split PDF: Done!"}, seen)
         End Using
         Assert.Equal({"input (1-3).pdf", "input (10-10).pdf", "input (4-6).pdf", "input (7-9).pdf"},
-                     Directory.GetFiles("outdirectory").Select(AddressOf Path.GetFileName).OrderBy(Function(n) n, StringComparer.Ordinal))
-        Assert.Equal({1, 2, 3}, PagesOf("outdirectory/input (1-3).pdf"))
-        Assert.Equal({4, 5, 6}, PagesOf("outdirectory/input (4-6).pdf"))
-        Assert.Equal({7, 8, 9}, PagesOf("outdirectory/input (7-9).pdf"))
-        Assert.Equal({10}, PagesOf("outdirectory/input (10-10).pdf"))
+                     Directory.GetFiles(OutDir).Select(AddressOf Path.GetFileName).OrderBy(Function(n) n, StringComparer.Ordinal))
+        Assert.Equal({1, 2, 3}, PagesOf(Path.Combine(OutDir, "input (1-3).pdf")))
+        Assert.Equal({4, 5, 6}, PagesOf(Path.Combine(OutDir, "input (4-6).pdf")))
+        Assert.Equal({7, 8, 9}, PagesOf(Path.Combine(OutDir, "input (7-9).pdf")))
+        Assert.Equal({10}, PagesOf(Path.Combine(OutDir, "input (10-10).pdf")))
     End Sub
 
     <Fact>
@@ -86,8 +86,8 @@ Public Class FormTests
             form.ComboBox3.SelectedItem = 8
             Assert.Equal(5, form.ComboBox1.SelectedItem)
             Answer(Sub() form.Button1.PerformClick())
-            Assert.Equal({"input (4-8).pdf"}, Directory.GetFiles("outdirectory").Select(AddressOf Path.GetFileName))
-            Assert.Equal({4, 5, 6, 7, 8}, PagesOf("outdirectory/input (4-8).pdf"))
+            Assert.Equal({"input (4-8).pdf"}, Directory.GetFiles(OutDir).Select(AddressOf Path.GetFileName))
+            Assert.Equal({4, 5, 6, 7, 8}, PagesOf(Path.Combine(OutDir, "input (4-8).pdf")))
 
             ' A start past the end pulls the end up to it.
             form.ComboBox2.SelectedItem = 9

@@ -5,8 +5,13 @@ Imports iTextSharp.text.pdf
 ' windows answered from a timer on the UI thread, and PDFs whose pages tell apart by width.
 Module Helpers
 
-    ' Form1 reads and writes Language.ini and outdirectory relative to the working directory.
+    ' Form1 writes the parts into outdirectory beside the program, whatever the working directory.
+    Friend ReadOnly OutDir As String = Path.Combine(Application.StartupPath, "outdirectory")
+
+    ' Form1 reads and writes Language.ini relative to the working directory; the program's
+    ' outdirectory is emptied.
     Sub NewWorkDir(Optional language As String = Nothing)
+        If Directory.Exists(OutDir) Then Directory.Delete(OutDir, True)
         Dim dir = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
         Directory.CreateDirectory(dir)
         Directory.SetCurrentDirectory(dir)
