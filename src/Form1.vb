@@ -266,7 +266,7 @@ Public Class Form1
 
     ' The three lists are handled on SelectedIndexChanged: Mono raises no TextChanged when a
     ' drop-down list's selection changes, while .NET raises both.
-    Private Sub ComboBox1_TextChanged(sender As Object, e As EventArgs) Handles ComboBox1.SelectedIndexChanged
+    Private Sub ComboBox1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboBox1.SelectedIndexChanged
 
         If RadioButton2.Checked = True Then
             ' In range mode the per-file count may not exceed the range length; range 3-7 caps it
@@ -277,7 +277,7 @@ Public Class Form1
         End If
     End Sub
 
-    Private Sub ComboBox2_TextChanged(sender As Object, e As EventArgs) Handles ComboBox2.SelectedIndexChanged
+    Private Sub ComboBox2_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboBox2.SelectedIndexChanged
         Using reader As New PdfReader(файл)
             ' These two checks keep start <= end, whichever box moved.
             If ComboBox3.SelectedItem < ComboBox2.SelectedItem Then
@@ -296,7 +296,7 @@ Public Class Form1
 
     End Sub
 
-    Private Sub ComboBox3_TextChanged(sender As Object, e As EventArgs) Handles ComboBox3.SelectedIndexChanged
+    Private Sub ComboBox3_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboBox3.SelectedIndexChanged
         Using reader As New PdfReader(файл)
             If ComboBox3.SelectedItem < ComboBox2.SelectedItem Then
                 ComboBox3.SelectedItem = ComboBox2.SelectedItem
