@@ -113,7 +113,7 @@ Public Class Form1
         ToolStripProgressBar_resize()
     End Sub
     '======================================================================================================
-    '                            ANNOTATION: ПІДГОНЯЄ ШИРИНУ СТАТУС-БАРА
+    '                            ПІДГОНЯЄ ШИРИНУ СТАТУС-БАРА
     Private Sub ToolStripProgressBar_resize()
         ' Fills the width left of the status label, less a 40 px margin. It is rerun whenever the
         ' label text or the form size changes.
